@@ -1,0 +1,27 @@
+Public Class frmDays
+    Private Sub btnDetermine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetermine.Click
+        Dim iMonth As Integer = mtbMonth.Text
+        Dim iYear As Integer = mtbYear.Text
+        Dim iDays As New Integer
+        Dim dtFirst As Date
+        Dim dtSecond As Date
+        Select Case iMonth
+            Case 4, 6, 9, 11
+                iDays = 30
+            Case 2
+                ' "1/1/" reads the same whether the culture puts the day or the month first.
+                dtFirst = "1/1/" & iYear
+                dtSecond = "1/1/" & iYear + 1
+                ' 366 days between this 1 January and the next marks a leap year, so February has
+                ' 29.
+                If DateDiff(DateInterval.Day, dtFirst, dtSecond) = 366 Then
+                    iDays = 29
+                Else
+                    iDays = 28
+                End If
+            Case Else
+                iDays = 31
+        End Select
+        txtOutput.Text = iMonth & "/" & iYear & "  has " & iDays & " days."
+    End Sub
+End Class
