@@ -7,21 +7,21 @@ Friend Module MessageBoxes
     ' Nothing when no box opened.
     Function PressAndClose(button As Button) As String
         Dim caption As String = Nothing
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                For Each dialog As Form In Application.OpenForms
-                    If dialog.Modal Then
-                        caption = dialog.Text
-                        timer.Stop()
-                        dialog.Close()
-                        Exit For
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        button.PerformClick()
-        timer.Dispose()
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each dialog As Form In Application.OpenForms
+                        If dialog.Modal Then
+                            caption = dialog.Text
+                            timer.Stop()
+                            dialog.Close()
+                            Exit For
+                        End If
+                    Next
+                End Sub
+            timer.Start()
+            button.PerformClick()
+        End Using
         Return caption
     End Function
 End Module
@@ -49,6 +49,16 @@ Public Class FicaTests
     Public Sub SocialSecurityFollowsTheCap(toDate As String, current As String, expected As Double)
         Assert.Equal(FormatCurrency(expected), Tax(toDate, current))
     End Sub
+
+    <Fact>
+    Public Sub EmptyBoxAsksForInput()
+        Using form As New _4_2_7.frmFICA
+            form.Show()
+            form.txtCurrent.Text = "1000"
+            Assert.NotNull(PressAndClose(form.btnCalculate))
+            Assert.Equal("", form.txtTax.Text)
+        End Using
+    End Sub
 End Class
 
 Public Class RaceTests
@@ -74,6 +84,15 @@ Public Class RaceTests
     <InlineData("6", "Out of the money.")>
     Public Sub OtherPositions(position As String, expected As String)
         Assert.Equal(expected, Outcome(position))
+    End Sub
+
+    <Fact>
+    Public Sub EmptyBoxAsksForInput()
+        Using form As New _4_3_1.frmRace
+            form.Show()
+            Assert.NotNull(PressAndClose(form.btnDescribe))
+            Assert.Equal("", form.txtOutcome.Text)
+        End Using
     End Sub
 End Class
 
@@ -126,6 +145,15 @@ Public Class AnalyzeTests
     <InlineData("@home", "The string begins with :  ;  <  =  >  ?  @  [  \  ]  ^  _  or  ' .")>
     Public Sub OtherFirstCharacters(text As String, expected As String)
         Assert.Equal(expected, Result(text))
+    End Sub
+
+    <Fact>
+    Public Sub EmptyBoxAsksForInput()
+        Using form As New _4_3_5.frmAnalyze
+            form.Show()
+            Assert.NotNull(PressAndClose(form.btnAnalyze))
+            Assert.Equal("", form.txtResult.Text)
+        End Using
     End Sub
 End Class
 
@@ -297,6 +325,16 @@ Public Class DaysTests
     Public Sub OtherMonths(month As String, year As String, expected As String)
         Assert.Equal(expected, Days(month, year))
     End Sub
+
+    <Fact>
+    Public Sub EmptyBoxAsksForInput()
+        Using form As New _4_4_3.frmDays
+            form.Show()
+            form.mtbMonth.Text = "02"
+            Assert.NotNull(PressAndClose(form.btnDetermine))
+            Assert.Equal("", form.txtOutput.Text)
+        End Using
+    End Sub
 End Class
 
 Public Class StatusTests
@@ -324,5 +362,15 @@ Public Class StatusTests
     <Fact>
     Public Sub EqualAmountsBreakEven()
         Assert.Equal("Break even", Status("100", "100"))
+    End Sub
+
+    <Fact>
+    Public Sub EmptyBoxAsksForInput()
+        Using form As New _4_2_5.frmStatus
+            form.Show()
+            form.txtRev.Text = "100"
+            Assert.NotNull(PressAndClose(form.btnShow))
+            Assert.Equal("", form.txtResult.Text)
+        End Using
     End Sub
 End Class

@@ -4,6 +4,10 @@ Public Class frmFICA
         Dim dblCurrent, dblTotalTax, dblMedicare, dblSocialSecurity As Double
 
         'Read earnings to date and for the current pay period
+        If Not IsNumeric(txtToDate.Text) OrElse Not IsNumeric(txtCurrent.Text) Then
+            MessageBox.Show("You must enter numbers for both earnings.")
+            Exit Sub
+        End If
         Dim dblToDate As Double = CDbl(txtToDate.Text)
         dblCurrent = CDbl(txtCurrent.Text)
 

@@ -3,8 +3,12 @@ Public Class frmRace
         'describes the horse's finishing position
 
         Dim position As Integer
-        ' Implicit conversion: empty or non-numeric text throws InvalidCastException, and decimals
-        ' round to a whole number.
+        ' Implicit conversion: decimals round to a whole number; empty or non-numeric text gets a
+        ' message instead.
+        If Not IsNumeric(txtPosition.Text) Then
+            MessageBox.Show("You must enter a number.")
+            Exit Sub
+        End If
         position = txtPosition.Text
 
         Select Case position

@@ -8,8 +8,11 @@ Public Class frmAnalyze
         'Get the input string.
         'Get the first character.
         strInputString = txtString.Text.ToUpper()
-        ' Empty input makes Substring throw ArgumentOutOfRangeException, so at least one character
-        ' is needed.
+        ' Substring needs at least one character, so empty input gets a message instead.
+        If strInputString = "" Then
+            MessageBox.Show("You must enter a string.")
+            Exit Sub
+        End If
         strFirstCharacter = strInputString.Substring(0, 1)
 
         'Analyze the first character.

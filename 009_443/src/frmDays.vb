@@ -1,5 +1,10 @@
 Public Class frmDays
     Private Sub btnDetermine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetermine.Click
+        ' An empty box can't be read as a number, so it gets a message instead.
+        If Not IsNumeric(mtbMonth.Text) OrElse Not IsNumeric(mtbYear.Text) Then
+            MessageBox.Show("You must enter a month and a year.")
+            Exit Sub
+        End If
         Dim iMonth As Integer = mtbMonth.Text
         Dim iYear As Integer = mtbYear.Text
         Dim iDays As New Integer

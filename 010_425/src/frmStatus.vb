@@ -4,8 +4,11 @@ Public Class frmStatus
 
         Dim Rev, Costs, Profit, Loss As Double
 
-        ' Implicit Text-to-Double conversion; empty or non-numeric input throws
-        ' InvalidCastException.
+        ' Implicit Text-to-Double conversion; empty or non-numeric input gets a message instead.
+        If Not IsNumeric(txtCosts.Text) OrElse Not IsNumeric(txtRev.Text) Then
+            MessageBox.Show("You must enter numbers for costs and revenue.")
+            Exit Sub
+        End If
         Costs = txtCosts.Text
         Rev = txtRev.Text
         If Costs = Rev Then
