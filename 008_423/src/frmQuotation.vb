@@ -1,13 +1,13 @@
 Public Class frmQuotation
 
     Private Sub btnDisplay_Click(sender As Object, e As EventArgs) Handles btnDisplay.Click
-        Dim strQuote As String
+        Dim strDefinition As String
 
-        strQuote = "Skittles is an old form of bowling in which a wooden disk is used to knock down nine pins arranged in a square."
+        strDefinition = "Skittles is an old form of bowling in which a wooden disk is used to knock down nine pins arranged in a square."
 
         ' ToUpper accepts lowercase n; blank or other letters skip the definition.
         If mtbAnswer.Text.ToUpper = "N" Then
-            MessageBox.Show(strQuote, "Definition")
+            MessageBox.Show(strDefinition, "Definition")
         End If
         ' Shown for every answer.
         txtQuote.Text = "Life ain't all beer and skittles. - Du Maurier (1894)"
