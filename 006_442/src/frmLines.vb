@@ -5,9 +5,9 @@ Public Class frmLines
         Dim strActorName As String = ""
         ' The selected item's first character is its number, so prefixes must stay single digits;
         ' no selection matches nothing and blanks the box.
-        Dim intLines As String = Strings.Left(lstLines.Text, 1)
+        Dim strLineNumber As String = Strings.Left(lstLines.Text, 1)
 
-        Select Case intLines
+        Select Case strLineNumber
 
             Case "1", "2"
 
