@@ -7,7 +7,7 @@ Public Class frmDays
         End If
         Dim iMonth As Integer = mtbMonth.Text
         Dim iYear As Integer = mtbYear.Text
-        Dim iDays As New Integer
+        Dim iDays As Integer
         Dim dtFirst As Date
         Dim dtSecond As Date
         Select Case iMonth
